@@ -10,6 +10,7 @@ Namespace ASP
     <System.Runtime.CompilerServices.CompilerGlobalScope()>
     Public Class indent_storerequisitiondetails_aspx
         Inherits Global.Indent_StoreRequisitionDetails
+        Implements Global.System.Web.SessionState.IRequiresSessionState
 
         Private Shared __initialized As Boolean
         Private Shared __stringResource As Object
@@ -610,7 +611,6 @@ Namespace ASP
             __ctrl.ApplyStyleSheetSkin(Me)
             __ctrl.ID = "btnCancel"
             __ctrl.Text = "Cancel"
-            __ctrl.Visible = False
             CType(__ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
             CType(__ctrl, IAttributeAccessor).SetAttribute("Style", "height: 30px; width: 100px;")
             Return __ctrl

@@ -59,16 +59,16 @@ Partial Class Indent_StoreRequisitionDetails
             _dt = New IndentBLL().GetRequisitionStoreStatus(StrReqNo)
             If _dt.Rows.Count > 0 Then
 
-                div_lblDocId.InnerText = _dt(0).Item("docno")
-                div_lblsysdate.InnerText = _dt(0).Item("docdate")
-                div_lblOutlet.InnerText = _dt(0).Item("outlet")
-                div_lblClinic.InnerText = _dt(0).Item("FromClinic")
-                div_lblClinicTo.InnerText = _dt(0).Item("ToClinic")
-                div_lblReqUser.InnerText = _dt(0).Item("requested")
-                div_lblStPh.InnerText = _dt(0).Item("STPH")
+                div_lblDocId.InnerText = _dt.Rows(0).Item("docno")
+                div_lblsysdate.InnerText = _dt.Rows(0).Item("docdate")
+                div_lblOutlet.InnerText = _dt.Rows(0).Item("outlet")
+                div_lblClinic.InnerText = _dt.Rows(0).Item("FromClinic")
+                div_lblClinicTo.InnerText = _dt.Rows(0).Item("ToClinic")
+                div_lblReqUser.InnerText = _dt.Rows(0).Item("requested")
+                div_lblStPh.InnerText = _dt.Rows(0).Item("STPH")
 
 
-                If _dt(0).Item("SRC_REQTO") = "S" Then
+                If _dt.Rows(0).Item("SRC_REQTO") = "S" Then
                     divStPh.InnerText = "Store"
                     div_lblReqType.InnerText = "Store"
 
@@ -76,10 +76,12 @@ Partial Class Indent_StoreRequisitionDetails
                     divStPh.InnerText = "Pharmacy"
                     div_lblReqType.InnerText = "Pharmacy"
                 End If
-                div_lblReqType.InnerText = _dt(0).Item("STPH")
+                div_lblReqType.InnerText = _dt.Rows(0).Item("STPH")
 
                 RptrStoreRequestTable.DataSource = _dt
                 RptrStoreRequestTable.DataBind()
+                imgbtn_excel.Visible = True
+                btnWord.Visible = True
 
             End If
             If _dt.Rows.Count = 0 Then
@@ -150,7 +152,7 @@ Partial Class Indent_StoreRequisitionDetails
             Dim link As New Literal()
             link.Text = hdn_value.Value
             RptrStoreRequestTable.RenderControl(htmlWrite)
-            Response.AppendHeader("content-disposition", "attachment;filename=RequisitioStatus.doc")
+            Response.AppendHeader("content-disposition", "attachment;filename=RequisitionStatus.doc")
             DT = obj.GetHospitalDetails()
             If DT.Rows.Count > 0 Then
                 Response.Write("<center><span style='color:Purple'><b>" & DT.Rows(0).Item("hoc_name").ToString() & "</b><br/>" & DT.Rows(0).Item("Address").ToString() & "<br />" & DT.Rows(0).Item("hoc_phone").ToString() & "</span></center><br>")

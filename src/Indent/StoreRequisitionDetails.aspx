@@ -216,7 +216,7 @@
                 Style="height: 30px; width: 100px; " />
             <asp:Button ID="btnWord" runat="server" Visible="false" Text="Word" class="NewButton"
                 Style="height: 30px; width: 100px;" />
-            <asp:Button ID="btnCancel" runat="server" Text="Cancel" Visible="false" class="NewButton"
+            <asp:Button ID="btnCancel" runat="server" Text="Cancel" class="NewButton"
                 Style="height: 30px; width: 100px;" />
             <input name="CloseButton" type="button" class="NewButton" id="CloseButton" value=" Close"
                 style="height: 30px; width: 100px; display: none;" />

@@ -75,5 +75,9 @@ else
 fi
 
 # The first request waits for Mono to load the site.
-for i in $(seq 60); do curl -sf -o /dev/null "http://127.0.0.1:$port/SignIn.axd" && break; sleep 1; done
+i=0
+until curl -sf -o /dev/null "http://127.0.0.1:$port/SignIn.axd"; do
+  i=$((i + 1)); [ $i -lt 60 ] || { echo "The site does not answer: see run/fastcgi.log." >&2; exit 1; }
+  sleep 1
+done
 echo "Open http://127.0.0.1:$port/Indent/StoreRequisitionDetails.aspx?ReqNo=<a requisition's docno>"

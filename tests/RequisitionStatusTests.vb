@@ -123,6 +123,7 @@ Public Class RequisitionStatusTests
     Public Sub BrowserRunsThePageScripts()
         Using browser As ChromeDriver = Site.Browser(Site.AddRequisition("S"))
             browser.ExecuteScript("ChagePageView()")
+            Assert.True(browser.FindElement(By.Id("tblPendingSearch")).Displayed)
             Assert.False(browser.FindElement(By.Id("dvProductGroupTable")).Displayed)
             browser.FindElement(By.Id("txtFromDate")).Click()
             Assert.True(browser.FindElement(By.Id("ui-datepicker-div")).Displayed)

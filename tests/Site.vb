@@ -101,12 +101,17 @@ Public Class Site
         options.AddArguments("--headless", "--no-sandbox", "--disable-gpu", "--disable-quic", "--no-first-run",
                              "--disable-background-networking", "--disable-component-update", "--disable-sync")
         Dim driver As New ChromeDriver(ChromeDriverService.CreateDefaultService("/usr/bin", "chromedriver"), options)
-        driver.Manage().Timeouts().ImplicitWait = TimeSpan.FromSeconds(10)
-        driver.Navigate().GoToUrl(Page & docNo)
-        driver.FindElement(By.Name("UserName")).SendKeys("ravi")
-        driver.FindElement(By.Name("OutletName")).SendKeys("Ward 3")
-        driver.FindElement(By.CssSelector("input[type=submit]")).Click()
-        driver.FindElement(By.Id("StoreRequisition"))
-        Return driver
+        Try
+            driver.Manage().Timeouts().ImplicitWait = TimeSpan.FromSeconds(10)
+            driver.Navigate().GoToUrl(Page & docNo)
+            driver.FindElement(By.Name("UserName")).SendKeys("ravi")
+            driver.FindElement(By.Name("OutletName")).SendKeys("Ward 3")
+            driver.FindElement(By.CssSelector("input[type=submit]")).Click()
+            driver.FindElement(By.Id("StoreRequisition"))
+            Return driver
+        Catch
+            driver.Dispose()
+            Throw
+        End Try
     End Function
 End Class

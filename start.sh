@@ -4,8 +4,11 @@
 set -e
 cd "$(dirname "$0")"
 root=$PWD run=$PWD/run port=8080 fastcgi=127.0.0.1:9001
-pgbin=/usr/lib/postgresql/15/bin
-as_postgres() { if [ "$(id -u)" = 0 ]; then runuser -u postgres -- "$@"; else "$@"; fi; }
+pgbin=/usr/lib/postgresql/15/bin db=$run/db
+# As root, PostgreSQL runs as the user postgres and nginx's workers as nobody, who may not enter the checkout:
+# the one database lives in the postgres user's home, and the workers run as root.
+[ "$(id -u)" = 0 ] && db=/var/lib/postgresql/requisition-status workers="user root;"
+as_postgres() { if [ "$(id -u)" = 0 ]; then (cd / && runuser -u postgres -- "$@"); else "$@"; fi; }
 stop_fastcgi() {
   [ -f run/fastcgi.pid ] || return 0
   pid=$(cat run/fastcgi.pid)
@@ -16,7 +19,7 @@ stop_fastcgi() {
 if [ "$1" = stop ]; then
   [ -f run/nginx.pid ] && nginx -e "$run/nginx-error.log" -c "$run/nginx.conf" -s stop || true
   stop_fastcgi
-  as_postgres $pgbin/pg_ctl -D run/db -m fast stop >/dev/null 2>&1 || true
+  as_postgres $pgbin/pg_ctl -D "$db" -m fast stop >/dev/null 2>&1 || true
   exit 0
 fi
 
@@ -25,14 +28,14 @@ dotnet build stubs/SignIn.vbproj -v:q -nologo
 [ -d node_modules/jquery ] || npm ci --no-audit --no-fund
 mkdir -p run
 
-if [ ! -d run/db ]; then
-  mkdir run/db
-  [ "$(id -u)" = 0 ] && chown postgres run/db
-  as_postgres $pgbin/initdb -A trust -U postgres -D run/db >/dev/null
+if [ ! -d "$db" ]; then
+  mkdir "$db"
+  [ "$(id -u)" = 0 ] && chown postgres "$db"
+  as_postgres $pgbin/initdb -A trust -U postgres -D "$db" >/dev/null
   fresh=1
 fi
-as_postgres $pgbin/pg_ctl -D run/db status >/dev/null 2>&1 ||
-  as_postgres $pgbin/pg_ctl -D run/db -l run/db/server.log -w -o "-p 5433 -k /tmp -c listen_addresses=127.0.0.1" start >/dev/null
+as_postgres $pgbin/pg_ctl -D "$db" status >/dev/null 2>&1 ||
+  as_postgres $pgbin/pg_ctl -D "$db" -l "$db/server.log" -w -o "-p 5433 -k /tmp -c listen_addresses=127.0.0.1" start >/dev/null
 if [ -n "$fresh" ]; then
   createdb -h 127.0.0.1 -p 5433 -U postgres indent
   psql -q -h 127.0.0.1 -p 5433 -U postgres -d indent -v ON_ERROR_STOP=1 -f src/App_Data/Schema.sql
@@ -43,6 +46,7 @@ fastcgi-mono-server4 /applications=/:"$root/src" /socket=tcp:$fastcgi >run/fastc
 echo $! >run/fastcgi.pid
 
 cat >run/nginx.conf <<EOF
+$workers
 pid $run/nginx.pid;
 events {}
 http {

@@ -24,8 +24,9 @@ Public Class Site
         End Using
     End Sub
 
+    ' Stops PostgreSQL in the folder where start.sh keeps it: as root, in the postgres user's home.
     Public Shared Sub StopDatabase()
-        Dim pgCtl() As String = {"/usr/lib/postgresql/15/bin/pg_ctl", "-D", "run/db", "-m", "fast", "stop"}
+        Dim pgCtl() As String = {"/usr/lib/postgresql/15/bin/pg_ctl", "-D", If(Environment.UserName = "root", "/var/lib/postgresql/requisition-status", "run/db"), "-m", "fast", "stop"}
         If Environment.UserName = "root" Then Run("runuser", {"-u", "postgres", "--"}.Concat(pgCtl).ToArray()) Else Run(pgCtl(0), pgCtl.Skip(1).ToArray())
     End Sub
 

@@ -29,8 +29,6 @@ dotnet build stubs/SignIn.vbproj -v:q -nologo
 mkdir -p run
 
 if [ ! -d "$db" ]; then
-  mkdir "$db"
-  [ "$(id -u)" = 0 ] && chown postgres "$db"
   as_postgres $pgbin/initdb -A trust -U postgres -D "$db" >/dev/null
   fresh=1
 fi

@@ -95,6 +95,7 @@ Partial Class Indent_StoreRequisitionDetails
 
         Catch ex As Exception
             objGenFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl, ex, "", "")
+            objGenFun.RunScript(Me, "ShowError('Error','Requisition could not be loaded');", True)
         End Try
     End Sub
     Protected Sub hidden_button_Click(sender As Object, e As EventArgs) Handles hidden_button.Click
@@ -161,7 +162,7 @@ Partial Class Indent_StoreRequisitionDetails
             Response.Write("<span style='color:Maroon'><b>Requisition Status</b>" & " " & " (Outlet : " & System.Web.HttpContext.Current.Session("IndentOutletName") & " )<br /></span><br>")
             Response.Charset = ""
             Response.Cache.SetCacheability(HttpCacheability.NoCache)
-            Response.ContentType = "application/vnd.ms-excel"
+            Response.ContentType = "application/msword"
             Me.EnableViewState = False
             Response.Write(sWriter.ToString())
             Response.Write("<tr>")

@@ -106,7 +106,6 @@ Partial Class Indent_StoreRequisitionDetails
         Dim sWriter As StringWriter = New StringWriter(sb)
         Dim htmlWrite As New HtmlTextWriter(sWriter)
         Try
-            Dim svalue As String = hdn_value.Value
             Dim link As New Literal()
             link.Text = hdn_value.Value
             link.RenderControl(htmlWrite)
@@ -136,8 +135,6 @@ Partial Class Indent_StoreRequisitionDetails
         Response.AppendHeader("content-disposition", "attachment;filename=PendingPrerequestList.doc")
         Response.ContentEncoding = System.Text.Encoding.UTF7
         Response.ContentType = "application/vnd-word"
-        Dim stringWrite As New StringWriter()
-        Dim htmlWrite As New HtmlTextWriter(stringWrite)
         Response.Output.Write("hello")
         Me.EnableViewState = True
     End Sub
@@ -149,9 +146,6 @@ Partial Class Indent_StoreRequisitionDetails
         Dim sWriter As StringWriter = New StringWriter(sb)
         Dim htmlWrite As New HtmlTextWriter(sWriter)
         Try
-            Dim svalue As String = hdn_value.Value
-            Dim link As New Literal()
-            link.Text = hdn_value.Value
             RptrStoreRequestTable.RenderControl(htmlWrite)
             Response.AppendHeader("content-disposition", "attachment;filename=RequisitionStatus.doc")
             DT = obj.GetHospitalDetails()
@@ -190,9 +184,6 @@ Partial Class Indent_StoreRequisitionDetails
         Dim htmlWrite As New HtmlTextWriter(sWriter)
         Try
 
-            Dim svalue As String = hdn_value.Value
-            Dim link As New Literal()
-            link.Text = hdn_value.Value
             RptrStoreRequestTable.RenderControl(htmlWrite)
             Response.AppendHeader("content-disposition", "attachment;filename=RequisitionStatus.xls")
             DT = obj.GetHospitalDetails()
